@@ -7,7 +7,7 @@ Public Class frmMain
   Dim objData As CData
 
   Dim SmsCounts As Integer
-  Dim objDataAcc As CDataAcc
+  Dim objDataAcc As CData
   Dim objDataTabletemp As DataTable
   '''''''''''''
   Dim CancelFlag As Boolean
@@ -28,7 +28,7 @@ Public Class frmMain
     TornetraUser = objDataTable.Rows(0).Item("mainusername")
     TornetraPass = objDataTable.Rows(0).Item("mainpass")
 
-    objDataAcc = New CDataAcc(Application.StartupPath & "\data\smsbox.tornetra")
+    objDataAcc = New CData(Application.StartupPath & "\data\smsbox.tornetra")
   End Sub
 
 
