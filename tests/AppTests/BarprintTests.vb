@@ -27,7 +27,7 @@ Public Class BarprintTests
         For Each pair As String In {"txtW=40", "txtH=50", "txtHn=12", "txtComp_x=2", "txtComp_y=3", "txtComp_f=8",
                                     "txtItem_x=2", "txtItem_y=10", "txtItem_f=10", "txtPrice_x=2", "txtPrice_y=20", "txtPrice_f=12",
                                     "txtPrice_xD1=2", "txtPrice_yD1=20", "txtPrice_fD1=9", "txtPrice_xD2=20", "txtPrice_yD2=20", "txtPrice_fD2=12",
-                                    "txtBar_x=3", "txtBar_y=30", "txtBar_H=10", "txtBar_tk=3", "txtBar_tn=1", "txtPrice_Curr=LE", "cmbComp=Shop"}
+                                    "txtBar_x=3", "txtBar_y=30", "txtBar_H=10", "txtBar_tk=3", "txtBar_tn=1", "txtPrice_Curr=LE", "cmbComp=متجر"}
             Box(pair.Split("="c)(0)).Text = pair.Split("="c)(1)
         Next
         Box("cmbPrinter").Text = printer
@@ -39,7 +39,7 @@ Public Class BarprintTests
     End Function
 
     Private Sub QueueTwoItems()
-        data.DatabaseCommand("insert into printed values ('Tea', '6221', 5, 12.5, 0)")
+        data.DatabaseCommand("insert into printed values ('شاى ليبتون', '6221', 5, 12.5, 0)")
         data.DatabaseCommand("insert into printed values ('Rice', '7001', 4, 9, 8)")
         Open(form)
     End Sub
@@ -98,14 +98,14 @@ Public Class BarprintTests
         QueueTwoItems()
         Dim oneUp As String = PrintAs("ELTRON", False)
         Assert.StartsWith(ChrW(2) & "m" & vbCrLf, oneUp)
-        For Each line As String In {"H12", "1911A0804400020Shop", "1911A1003700020Tea", "1911A1202700020" & "12.5 LE",
+        For Each line As String In {"H12", "1911A0804400020متجر", "1911A1003700020شاى ليبتون", "1911A1202700020" & "12.5 LE",
                                     "1A1310001700030" & "6221", "Q0005", "1911A0902700020" & "9 LE", "1911A1202700200" & "8 LE", "Q0004"}
             Assert.Contains(vbCrLf & line & vbCrLf, oneUp)
         Next
 
         ' Two-up: the copies are halved and rounded up, the second label based on half the height.
         Dim twoUp As String = PrintAs("ELTRON", True)
-        For Each line As String In {"1911A0804400020Shop", "1911A0801900020Shop", "Q0003", "Q0002"}
+        For Each line As String In {"1911A0804400020متجر", "1911A0801900020متجر", "Q0003", "Q0002"}
             Assert.Contains(vbCrLf & line & vbCrLf, twoUp)
         Next
     End Sub
@@ -125,14 +125,14 @@ Public Class BarprintTests
         QueueTwoItems()
         Dim oneUp As String = PrintAs("TSC", False)
         For Each line As String In {"CLS", "SIZE 40 mm, 50 mm", "DENSITY 12", "GAP 3 mm, 0 mm", "DIRECTION 1",
-                                    "TEXT 16,24,""ARIAL"",0,64,64,""Shop""", "TEXT 16,160,""ARIAL"",0,96,96,""12.5 LE""",
+                                    "TEXT 16,24,""ARIAL"",0,64,64,""متجر""", "TEXT 16,80,""ARIAL"",0,80,80,""شاى ليبتون""", "TEXT 16,160,""ARIAL"",0,96,96,""12.5 LE""",
                                     "BARCODE 24,240,""128"",80,1,0,3,1,""6221""", "PRINT 1,5",
                                     "TEXT 16,160,""ARIAL"",0,72,72,""9 LE""", "TEXT 160,160,""ARIAL"",0,96,96,""8 LE""", "BAR 16,177.6,90,3", "PRINT 1,4"}
             Assert.Contains(line & vbCrLf, oneUp)
         Next
 
         Dim twoUp As String = PrintAs("GPRINTER", True)
-        For Each line As String In {"TEXT 16,224,""ARIAL"",0,64,64,""Shop""", "BARCODE 24,440,""128"",80,1,0,3,1,""6221""", "PRINT 1,3",
+        For Each line As String In {"TEXT 16,224,""ARIAL"",0,64,64,""متجر""", "TEXT 16,280,""ARIAL"",0,80,80,""شاى ليبتون""", "BARCODE 24,440,""128"",80,1,0,3,1,""6221""", "PRINT 1,3",
                                     "BAR 16,172,80,3", "BAR 16,372,80,3", "PRINT 1,2"}
             Assert.Contains(line & vbCrLf, twoUp)
         Next
