@@ -55,11 +55,12 @@ Public Class frmMain
   Private Sub AddThisSmsinSent()
     On Error Resume Next
     Dim msgx As String
+    AllDoneOK = True
     msgx = "Insert Into sentbox "
     msgx = msgx & "(smstxt,edate,etime,snumber,ecode,ename)"
     msgx = msgx & "Values ("
     msgx = msgx & "'" & SqlText(lblSms.Text.Trim()) & "' , "
-    msgx = msgx & "#" & Date.Today & "#, "
+    msgx = msgx & "#" & Date.Today.ToString("d", Globalization.CultureInfo.InvariantCulture) & "#, "
     msgx = msgx & "'" & Date.Now().ToString() & "' , "
     msgx = msgx & "'" & SqlText(lblNum.Text.Trim()) & "' , "
     msgx = msgx & "'" & SqlText(lblEcode.Text) & "' , "
@@ -67,7 +68,7 @@ Public Class frmMain
     objDataAcc.DatabaseCommand(msgx)
 
     msgx = "delete from outbox where eid = " & Val(lblEid.Text)
-    objDataAcc.DatabaseCommand(msgx)
+    If AllDoneOK Then objDataAcc.DatabaseCommand(msgx)
   End Sub
 
   Private Function GettimefromNow() As String
@@ -88,7 +89,7 @@ Public Class frmMain
     On Error Resume Next
     Dim tmpS As Long, h1 As Integer, m1 As Integer, s1 As Integer
 
-    tmpS = EE / 10140017
+    tmpS = EE / TimeSpan.TicksPerSecond
     h1 = Int(tmpS / 3600)
     tmpS = tmpS - (h1 * 3600)
     m1 = Int(tmpS / 60)
@@ -129,7 +130,7 @@ Public Class frmMain
         System.Threading.Thread.Sleep(Val(TXTp1.Text))
         RetCode = SendSMS(objDataTabletemp.Rows(i).Item("smstxt").ToString, objDataTabletemp.Rows(i).Item("snumber").ToString)
 
-        lblC01.Text = Val(lblC01.Text) + 1
+        If RetCode = 0 Or RetCode = -10 Then lblC01.Text = Val(lblC01.Text) + 1
         lblC02.Text = Val(lblCount.Text) - Val(lblC01.Text)
 
         Application.DoEvents()
@@ -138,19 +139,19 @@ Public Class frmMain
           Exit Sub
         End If
 
-        AddThisSmsinSent()
+        If RetCode = 0 Or RetCode = -10 Then AddThisSmsinSent()
         If EndTheRun = 1 Then
           Exit Sub
         End If
         ElapsTimec = Now.Ticks - begainTime
         lblElapsTime.Text = GetTimeElpsFromNum(ElapsTimec)
         If Val(lblC01.Text) >= 1 Then
-          TestSpeed = Int(ElapsTimec / 10140017 / Val(lblC01.Text))
+          TestSpeed = Int(ElapsTimec / TimeSpan.TicksPerSecond / Val(lblC01.Text))
           If TestSpeed >= 1 Then RemainTimec = Int(3600 / TestSpeed * 1.4)
 
           lblTestSpeed.Text = RemainTimec & " /Hr"
           Dim tmpx As Long = Val(lblC02.Text) * TestSpeed
-          lblRemTime.Text = GetTimeElpsFromNum(tmpx * 10140017)
+          lblRemTime.Text = GetTimeElpsFromNum(tmpx * TimeSpan.TicksPerSecond)
           lblFinTime.Text = DateAdd(DateInterval.Second, tmpx, Now()).ToString()
         End If
 
@@ -213,10 +214,14 @@ Public Class frmMain
 
 
   Private Function SendThisSms(ByVal SMStxt As String, ByVal numb As String) As Integer
+    On Error GoTo NoAnswer
     Dim RetVal As Integer
     Dim Obj1 As New MeldeRio.VLsms.Service
     RetVal = Obj1.SendSMS(TornetraUser, TornetraPass, SMStxt, "A", lblNike.Text, numb)
     Return RetVal
+NoAnswer:
+    'no answer from the gateway: the fault is recorded under the error's number
+    Return Err.Number
   End Function
 
   Private Sub AddNewSmsFault(ByVal EE As Integer)
@@ -291,6 +296,7 @@ Public Class frmMain
     If CancelFlag = True Then GoTo lab0
 
     EndTheRun = 0
+    lblC01.Text = "0"
     Application.DoEvents()
     TestNumbers()
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Sends every queued outbox row as an SMS through a serial-attached modem and then moves the row
+''' Sends every queued outbox row as an SMS through a serial-attached modem and moves each sent row
 ''' to the sent box, while showing per-prefix counts, speed and time estimates. On load, Reset opens
 ''' the database, TryToConnect finds a modem port through WMI and picks the message centre from the
 ''' AT+CIMI reply, and GetTotalOFsms counts the queue. btnRun_Click then calls TestNumbers, which
@@ -25,7 +25,7 @@ Public Class frmSendSmsV
     ''' </summary>
     Dim CancelFlag As Boolean
     ''' <summary>
-    ''' Set to 1 by btnCancel_Click and checked right after a row is moved to the sent box, so a run
+    ''' Set to 1 by btnCancel_Click and checked right after a row is sent and moved, so a run
     ''' can stop between rows.
     ''' </summary>
     Private EndTheRun As Integer = 0
@@ -69,11 +69,13 @@ Public Class frmSendSmsV
 
     End Sub
     ''' <summary>
-    ''' Copies the message now shown in the labels into sentbox and then deletes its outbox row by
-    ''' eid, so it must run after TestNumbers has filled those labels for the same row.
+    ''' Copies the message now shown in the labels into sentbox and then, when that insert worked,
+    ''' deletes its outbox row by eid, so it must run after TestNumbers has filled those labels for
+    ''' the same row.
     ''' </summary>
     Private Sub AddThisSmsinSent()
         On Error Resume Next
+        AllDoneOK = True
         Dim SQL As String = "Insert Into sentbox "
         SQL &= "(smstxt,edate,etime,snumber,ecode,ename)"
         SQL &= "Values ("
@@ -81,7 +83,7 @@ Public Class frmSendSmsV
         ' Single quotes are doubled so that text containing an apostrophe still gives a valid SQL
         ' string literal.
         SQL &= "'" & lblSms.Text.Trim.Replace("'", "''") & "' , " ' smstxt
-        SQL &= "#" & Date.Today & "#, " ' edate
+        SQL &= "#" & Date.Today.ToString("d", Globalization.CultureInfo.InvariantCulture) & "#, " ' edate
         SQL &= "'" & Date.Now.ToString & "' , " ' etime
         SQL &= "'" & lblNum.Text.Trim.Replace("'", "''") & "' , " ' snumber
         SQL &= "'" & lblEcode.Text.Replace("'", "''") & "' , " ' ecode
@@ -89,7 +91,7 @@ Public Class frmSendSmsV
 
         objData.DatabaseCommand(SQL)
         SQL = "delete from outbox where eid = " & Val(lblEid.Text)
-        objData.DatabaseCommand(SQL)
+        If AllDoneOK Then objData.DatabaseCommand(SQL)
     End Sub
     ''' <summary>
     ''' Builds a 12-hour clock string from the current time. Hour 13 becomes "01 PM", hour 12 stays
@@ -156,8 +158,8 @@ Public Class frmSendSmsV
 
     ''' <summary>
     ''' The main send loop. It switches the modem to PDU mode, then walks the outbox once in row
-    ''' order, sends only rows whose prefix checkbox is ticked, moves each row to the sent box and
-    ''' updates the timing labels.
+    ''' order, sends only rows whose prefix checkbox is ticked, moves each sent row to the sent box
+    ''' and updates the timing labels.
     ''' </summary>
     Private Sub TestNumbers()
         On Error Resume Next
@@ -199,24 +201,25 @@ Public Class frmSendSmsV
                 lblEid.Text = objDataTabletemp.Rows(i).Item("eid").ToString
 
                 ' The prefix decides which counter goes down and which SmsComCount slot goes up. A
-                ' ticked checkbox is needed for the row to be sent.
+                ' ticked checkbox is needed for the row to be sent, and only a sent row is moved.
+                AllDoneOK = False
                 If objDataTabletemp.Rows(i).Item("snumber").ToString.Substring(0, 3) = "012" And ckBM.Checked Then
                     chargeThisNumber(objDataTabletemp.Rows(i).Item("snumber").ToString, objDataTabletemp.Rows(i).Item("smstxt").ToString)
                     lblCountM.Text = Val(lblCountM.Text) - 1
-                    SmsComCount(0) += 1
+                    If AllDoneOK Then SmsComCount(0) += 1
                 ElseIf objDataTabletemp.Rows(i).Item("snumber").ToString.Substring(0, 3) = "010" And ckBV.Checked Then
                     chargeThisNumber(objDataTabletemp.Rows(i).Item("snumber").ToString, objDataTabletemp.Rows(i).Item("smstxt").ToString)
                     lblCountV.Text = Val(lblCountV.Text) - 1
-                    SmsComCount(1) += 1
+                    If AllDoneOK Then SmsComCount(1) += 1
                 ElseIf objDataTabletemp.Rows(i).Item("snumber").ToString.Substring(0, 3) = "011" And ckBE.Checked Then
                     chargeThisNumber(objDataTabletemp.Rows(i).Item("snumber").ToString, objDataTabletemp.Rows(i).Item("smstxt").ToString)
                     lblCountE.Text = Val(lblCountE.Text) - 1
-                    SmsComCount(2) += 1
+                    If AllDoneOK Then SmsComCount(2) += 1
                 End If
 
-                AddThisSmsinSent()
+                If AllDoneOK Then AddThisSmsinSent()
 
-                ' Checked only after the row has been moved, so a cancel never leaves the shown
+                ' Checked only after the row has been handled, so a cancel never leaves the shown
                 ' message half-processed.
                 If EndTheRun = 1 Then
                     Exit Sub
@@ -227,11 +230,10 @@ Public Class frmSendSmsV
 
                 If Val(lblC01.Text) >= 1 Then
 
-                    ' Average time units per sent message, divided by the fixed constant used
-                    ' throughout the form. Example: 300 units after 60 sent gives iConnection 5,
-                    ' so sSpeed = Int(3600 / 5 * 1.4) = 1008 per hour. If the average is below one
-                    ' unit, iConnection is 0 and sSpeed keeps its previous value.
-                    iConnection = Int(ElapsTimec / 10140017 / Val(lblC01.Text))
+                    ' Average seconds per sent message. Example: 300 seconds after 60 sent gives
+                    ' iConnection 5, so sSpeed = Int(3600 / 5 * 1.4) = 1008 per hour. If the average
+                    ' is below one second, iConnection is 0 and sSpeed keeps its previous value.
+                    iConnection = Int(ElapsTimec / TimeSpan.TicksPerSecond / Val(lblC01.Text))
                     If iConnection >= 1 Then
                         sSpeed = Int(3600 / iConnection * 1.4)
                     End If
@@ -239,7 +241,7 @@ Public Class frmSendSmsV
                     lblTestSpeed.Text = sSpeed & " /Hr"
                     ''Show remain time
                     aLLWORK = (Val(lblC02.Text) * iConnection)
-                    lblRemTime.Text = GetTimeElpsFromNum((aLLWORK * 10140017))
+                    lblRemTime.Text = GetTimeElpsFromNum((aLLWORK * TimeSpan.TicksPerSecond))
 
                     FinTime = DateAdd(DateInterval.Second, aLLWORK, Now)
                     lblFinTime.Text = FinTime.ToString
@@ -261,9 +263,9 @@ Public Class frmSendSmsV
 
     End Sub
     ''' <summary>
-    ''' Turns a tick difference into "hh:mm:ss" after dividing by the same constant TestNumbers
-    ''' uses. Example: a quotient of 3725 gives Int(3725 / 3600) = 1 hour, leaving 125, then 2
-    ''' minutes, leaving 5 seconds, so the result is "01:02:05".
+    ''' Turns a tick difference into seconds and then "hh:mm:ss". Example: 3725 seconds give
+    ''' Int(3725 / 3600) = 1 hour, leaving 125, then 2 minutes, leaving 5 seconds, so the result is
+    ''' "01:02:05".
     ''' </summary>
     Private Function GetTimeElpsFromNum(ByVal EE As Long) As String
         On Error Resume Next
@@ -272,7 +274,7 @@ Public Class frmSendSmsV
         Dim tLOC1 As Long
 
         Dim sSec, sMinn, sHours As Integer
-        tLOC1 = EE / 10140017
+        tLOC1 = EE / TimeSpan.TicksPerSecond
         sHours = Int(tLOC1 / 3600)
         tLOC1 = tLOC1 - (sHours * 3600)
         sMinn = Int(tLOC1 / 60)
@@ -283,13 +285,16 @@ Public Class frmSendSmsV
     End Function
     ''' <summary>
     ''' Waits TXTp1 milliseconds (1000 by default), sends the message, then updates the done count
-    ''' and sets remaining = lblCount - lblC01. For example, 100 queued and 1 done leaves 99.
+    ''' and sets remaining = lblCount - lblC01. For example, 100 queued and 1 done leaves 99. When
+    ''' the send fails, AllDoneOK stays False and nothing is counted.
     ''' </summary>
     Private Sub chargeThisNumber(ByVal EE As String, ByVal Esmstxt As String)
         On Error Resume Next
 
         Threading.Thread.Sleep(Val(TXTp1.Text))
         SendSMS(Esmstxt.Trim, EE)
+        If Err.Number <> 0 Then Exit Sub
+        AllDoneOK = True
         lblC01.Text = Val(lblC01.Text) + 1
         lblC02.Text = Val(lblCount.Text) - Val(lblC01.Text)
         Application.DoEvents()
@@ -643,8 +648,9 @@ ByVal e As System.EventArgs) Handles btnRun.Click
         txtInfo.Text = "بدا التنفيذ"
         Application.DoEvents()
 
-        ' The per-prefix counters are reset for each run, so the summary shows only this run's
-        ' sends.
+        ' The done and per-prefix counters are reset for each run, so the summary shows only this
+        ' run's sends.
+        lblC01.Text = "0"
         SmsComCount(0) = 0
         SmsComCount(1) = 0
         SmsComCount(2) = 0

@@ -110,7 +110,14 @@ Public Class MeldeRioTests
         Queue("01001234567", "Offer #1, it's today")
         Queue("01112345678", arabic)
         Dim before As Integer = GatewayLines().Length
-        Dim main As frmMain = Run(10)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Dim main As frmMain
+        Try
+            main = Run(10)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
 
         Assert.Equal({"01001234567" & vbTab & "SampleCo" & vbTab & "Offer #1, it's today", "01112345678" & vbTab & "SampleCo" & vbTab & arabic},
                      GatewayLines().Skip(before))
@@ -118,6 +125,8 @@ Public Class MeldeRioTests
         Assert.Equal(3L, CLng(Scalar(company, "select sum(smscount) from sentsms")))
         Assert.Equal(0L, Count(outbox, "outbox"))
         Assert.Equal({"Offer #1, it's today", arabic}, outbox.QueryDatabase("select smstxt from sentbox order by eid").Rows.Cast(Of DataRow)().Select(Function(r) r.Item(0).ToString()))
+        ' A day/month culture still writes the date literal month first.
+        Assert.Equal(Date.Today.ToString("MM\/dd\/yyyy"), Scalar(outbox, "select edate from sentbox"))
         Assert.Equal("2", Ctl(Of Control)(main, "lblC01").Text)
     End Sub
 
@@ -139,7 +148,7 @@ Public Class MeldeRioTests
     End Sub
 
     <Fact>
-    Sub GatewayErrorIsRecordedAsAFault()
+    Sub GatewayErrorOrNoAnswerIsRecordedAsAFaultAndTheMessageStaysQueued()
         company.DatabaseCommand("update maingen set mainpass = 'wrong'")
         Queue("01001234567", "refused")
         Dim main As frmMain = Run(5)
@@ -147,7 +156,22 @@ Public Class MeldeRioTests
         Dim fault As DataRow = company.QueryDatabase("select * from faultsms").Rows(0)
         Assert.Equal({"-1", "1", "refused"}, {fault.Item("retErr").ToString(), fault.Item("smscount").ToString(), fault.Item("smstxt").ToString()})
         Assert.Equal(1, CInt(Scalar(company, "select retbal from clientstable")))
-        Assert.Equal(1L, Count(outbox, "sentbox"))
+        Assert.Equal({1L, 0L}, {Count(outbox, "outbox"), Count(outbox, "sentbox")})
+        Assert.Equal("0", Ctl(Of Control)(main, "lblC01").Text)
+
+        ' No gateway listens on the discard port: the call throws.
+        Dim settings As Configuration.SettingsBase = DirectCast(GetType(frmMain).Assembly.GetType("MeldeRio.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.SettingsBase)
+        Dim url As Object = settings("CyveliaSms_VLsms_Service")
+        settings("CyveliaSms_VLsms_Service") = "http://localhost:9/Service.asmx"
+        Try
+            company.DatabaseCommand("update maingen set mainpass = 'gwpass'")
+            main = Run(5)
+        Finally
+            settings("CyveliaSms_VLsms_Service") = url
+        End Try
+        Assert.StartsWith("Error no ", Status(main))
+        Assert.Equal({2L, 2L}, {Count(company, "faultsms"), CLng(Scalar(company, "select retbal from clientstable"))})
+        Assert.Equal({1L, 0L}, {Count(outbox, "outbox"), Count(outbox, "sentbox")})
     End Sub
 
     <Fact>

@@ -57,4 +57,21 @@ Public Class SendSmsVTests
         Assert.Equal({"2", "1", "1", "5"}, {Ctl(Of Control)(form, "lblCountM").Text, Ctl(Of Control)(form, "lblCountV").Text,
                                            Ctl(Of Control)(form, "lblCountE").Text, Ctl(Of Control)(form, "lblCount").Text})
     End Sub
+
+    ''' <summary>
+    ''' No modem answers: under Mono, COM1 names no device.
+    ''' </summary>
+    <Fact>
+    Sub RunWithoutAModemMovesNothing()
+        Dim outbox As CData = FreshCopy("smsbox.tornetra")
+        For Each number As String In {"01211111111", "01511111111"}
+            outbox.DatabaseCommand("insert into outbox (smstxt, snumber) values ('hi', '" & number & "')")
+        Next
+        SetPrivate(form, "objData", outbox)
+        Ctl(Of Control)(form, "TXTp1").Text = "0"
+        DirectCast(form.GetType().GetField("_SP1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form), IO.Ports.SerialPort).PortName = "COM1"
+        CallPrivate(form, "TestNumbers")
+        Assert.Equal({2L, 0L}, {CLng(Scalar(outbox, "select count(*) from outbox")), CLng(Scalar(outbox, "select count(*) from sentbox"))})
+        Assert.Equal("0", Ctl(Of Control)(form, "lblC01").Text)
+    End Sub
 End Class
