@@ -13,13 +13,13 @@ Public Class frmPrintBarcode
 
   Private Declare Sub closeport Lib "tsclib.dll" ()
 
-  Private Declare Sub sendcommand Lib "tsclib.dll" (ByVal command_Renamed As String)
+  Private Declare Sub sendcommand Lib "tsclib.dll" (ByVal command As String)
 
   Private Declare Sub setup Lib "tsclib.dll" (ByVal LabelWidth As String, ByVal LabelHeight As String, ByVal Speed As String, ByVal Density As String, ByVal Sensor As String, ByVal Vertical As String, ByVal Offset As String)
 
   Private Declare Sub downloadpcx Lib "tsclib.dll" (ByVal Filename As String, ByVal ImageName As String)
 
-  Private Declare Sub barcode Lib "tsclib.dll" (ByVal X As String, ByVal Y As String, ByVal CodeType As String, ByVal Height_Renamed As String, ByVal Readable As String, ByVal rotation As String, ByVal Narrow As String, ByVal Wide As String, ByVal Code As String)
+  Private Declare Sub barcode Lib "tsclib.dll" (ByVal X As String, ByVal Y As String, ByVal CodeType As String, ByVal Height As String, ByVal Readable As String, ByVal rotation As String, ByVal Narrow As String, ByVal Wide As String, ByVal Code As String)
 
   Private Declare Sub printerfont Lib "tsclib.dll" (ByVal X As String, ByVal Y As String, ByVal FontName As String, ByVal rotation As String, ByVal Xmul As String, ByVal Ymul As String, ByVal Content As String)
 
@@ -31,7 +31,7 @@ Public Class frmPrintBarcode
 
   Private Declare Sub nobackfeed Lib "tsclib.dll" ()
 
-  Private Declare Sub windowsfont Lib "tsclib.dll" (ByVal X As Short, ByVal Y As Short, ByVal fontheight_Renamed As Short, ByVal rotation As Short, ByVal fontstyle As Short, ByVal fontunderline As Short, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal FaceName As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal TextContent As String)
+  Private Declare Sub windowsfont Lib "tsclib.dll" (ByVal X As Short, ByVal Y As Short, ByVal fontheight As Short, ByVal rotation As Short, ByVal fontstyle As Short, ByVal fontunderline As Short, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal FaceName As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal TextContent As String)
 #End Region
 
 
@@ -582,9 +582,8 @@ Public Class frmPrintBarcode
     Dim vall As Integer
     If objDataTabletemp.Rows.Count > 0 Then
       vall = MsgBox("الطابع موجود من قبل هل تريد استبدالة", vbQuestion + vbOKCancel)
-      ' 1 is the OK result of the prompt. Replacing is a delete followed by an insert, not a
-      ' single update.
-      If vall = 1 Then
+      ' Replacing is a delete followed by an insert, not a single update.
+      If vall = MsgBoxResult.Ok Then
         Dim SQLstr1 As String = "delete from labelsData where labelname = '" & cmbLabel.Text.Trim.Replace("'", "''") & "'"
         objData.DatabaseCommand(SQLstr1)
       Else
@@ -646,8 +645,8 @@ Public Class frmPrintBarcode
 
   End Sub
   Private Sub cmbLabel_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbLabel.KeyPress
-    ' The Enter key (13) loads the typed layout. An empty name is ignored.
-    If Asc(e.KeyChar) = 13 And cmbLabel.Text.Trim <> "" Then
+    ' The Enter key loads the typed layout. An empty name is ignored.
+    If e.KeyChar = ControlChars.Cr And cmbLabel.Text.Trim <> "" Then
       GetlabelDataFromDB(cmbLabel.Text.Trim)
     End If
   End Sub
