@@ -124,7 +124,7 @@ Public Class frmSendSmsV
     ''' deletes message indices 0 to 30 one at a time. The modem's replies are never read, so the
     ''' fixed sleeps are what pace the commands.
     ''' </summary>
-    Private Sub cLEARaLLSMS()
+    Private Sub ClearAllSMS()
         SP1.WriteLine("AT+CMGF=1" & vbCr)
         Threading.Thread.Sleep(150)
         txtInfo.Text = "جارى مسح الرسائل" & vbCrLf & txtInfo.Text
@@ -149,7 +149,6 @@ Public Class frmSendSmsV
     ''' </summary>
     Private SmsMaxLength As Integer
     Private msgIndex As Integer
-    Private DataCodingSchem As Integer
     Private SMSObject As Object
     Private DataCodingScheme As MeldeRio.SMS.Encoder.SMS.ENUM_TP_DCS
     Private ValidPeriod As MeldeRio.SMS.Encoder.SMS.ENUM_TP_VPF
@@ -166,27 +165,22 @@ Public Class frmSendSmsV
         lblTestSpeed.Text = ""
         lblRemTime.Text = ""
         lblFinTime.Text = ""
-        Dim lastinput As String
-        Dim NTEM As String
-        Dim Gr1 As Boolean = False
 
         If Not SP1.IsOpen Then SP1.Open()
         ' Reads and discards anything already waiting on the port.
-        lastinput = SP1.ReadExisting()
+        SP1.ReadExisting()
 
         ' Pdu Mode 
-        NTEM = "AT+CMGF=0"
         ' AT+CMGF=0 selects PDU mode, which SendPDU relies on when it sends AT+CMGS with an octet
         ' count instead of a number.
-        SP1.WriteLine(NTEM & vbCr)
+        SP1.WriteLine("AT+CMGF=0" & vbCr)
         Threading.Thread.Sleep(500)
 
         ' Start time in ticks; every elapsed and speed figure below is measured from here.
         begainTime = Now.Ticks
-        Dim iConnection As Long
-        Dim sSpeed As Long
-        Dim aLLWORK As Long
-        Dim FinTime As Date
+        Dim SecPerSms As Long
+        Dim SmsPerHour As Long
+        Dim RemainSecs As Long
 
         objDataTabletemp = objData.QueryDatabase("SELECT * FROM outbox ")
         If objDataTabletemp.Rows.Count > 0 Then
@@ -231,20 +225,19 @@ Public Class frmSendSmsV
                 If Val(lblC01.Text) >= 1 Then
 
                     ' Average seconds per sent message. Example: 300 seconds after 60 sent gives
-                    ' iConnection 5, so sSpeed = Int(3600 / 5 * 1.4) = 1008 per hour. If the average
-                    ' is below one second, iConnection is 0 and sSpeed keeps its previous value.
-                    iConnection = Int(ElapsTimec / TimeSpan.TicksPerSecond / Val(lblC01.Text))
-                    If iConnection >= 1 Then
-                        sSpeed = Int(3600 / iConnection * 1.4)
+                    ' SecPerSms 5, so SmsPerHour = Int(3600 / 5 * 1.4) = 1008. If the average is
+                    ' below one second, SecPerSms is 0 and SmsPerHour keeps its previous value.
+                    SecPerSms = Int(ElapsTimec / TimeSpan.TicksPerSecond / Val(lblC01.Text))
+                    If SecPerSms >= 1 Then
+                        SmsPerHour = Int(3600 / SecPerSms * 1.4)
                     End If
 
-                    lblTestSpeed.Text = sSpeed & " /Hr"
+                    lblTestSpeed.Text = SmsPerHour & " /Hr"
                     ''Show remain time
-                    aLLWORK = (Val(lblC02.Text) * iConnection)
-                    lblRemTime.Text = GetTimeElpsFromNum((aLLWORK * TimeSpan.TicksPerSecond))
+                    RemainSecs = (Val(lblC02.Text) * SecPerSms)
+                    lblRemTime.Text = GetTimeElpsFromNum((RemainSecs * TimeSpan.TicksPerSecond))
 
-                    FinTime = DateAdd(DateInterval.Second, aLLWORK, Now)
-                    lblFinTime.Text = FinTime.ToString
+                    lblFinTime.Text = DateAdd(DateInterval.Second, RemainSecs, Now).ToString
 
 
                 End If
@@ -267,32 +260,30 @@ Public Class frmSendSmsV
     ''' Int(3725 / 3600) = 1 hour, leaving 125, then 2 minutes, leaving 5 seconds, so the result is
     ''' "01:02:05".
     ''' </summary>
-    Private Function GetTimeElpsFromNum(ByVal EE As Long) As String
+    Private Function GetTimeElpsFromNum(ByVal ETicks As Long) As String
         On Error Resume Next
 
-        Dim TimeElps As String
-        Dim tLOC1 As Long
+        Dim tmpS As Long
 
         Dim sSec, sMinn, sHours As Integer
-        tLOC1 = EE / TimeSpan.TicksPerSecond
-        sHours = Int(tLOC1 / 3600)
-        tLOC1 = tLOC1 - (sHours * 3600)
-        sMinn = Int(tLOC1 / 60)
-        tLOC1 = tLOC1 - (sMinn * 60)
-        sSec = CInt(tLOC1)
-        TimeElps = sHours.ToString("00") & ":" & sMinn.ToString("00") & ":" & sSec.ToString("00")
-        Return TimeElps
+        tmpS = ETicks / TimeSpan.TicksPerSecond
+        sHours = Int(tmpS / 3600)
+        tmpS = tmpS - (sHours * 3600)
+        sMinn = Int(tmpS / 60)
+        tmpS = tmpS - (sMinn * 60)
+        sSec = CInt(tmpS)
+        Return sHours.ToString("00") & ":" & sMinn.ToString("00") & ":" & sSec.ToString("00")
     End Function
     ''' <summary>
     ''' Waits TXTp1 milliseconds (1000 by default), sends the message, then updates the done count
     ''' and sets remaining = lblCount - lblC01. For example, 100 queued and 1 done leaves 99. When
     ''' the send fails, AllDoneOK stays False and nothing is counted.
     ''' </summary>
-    Private Sub chargeThisNumber(ByVal EE As String, ByVal Esmstxt As String)
+    Private Sub chargeThisNumber(ByVal ENumber As String, ByVal Esmstxt As String)
         On Error Resume Next
 
         Threading.Thread.Sleep(Val(TXTp1.Text))
-        SendSMS(Esmstxt.Trim, EE)
+        SendSMS(Esmstxt.Trim, ENumber)
         If Err.Number <> 0 Then Exit Sub
         AllDoneOK = True
         lblC01.Text = Val(lblC01.Text) + 1
@@ -305,7 +296,7 @@ Public Class frmSendSmsV
     ''' for PDU encoding.
     ''' </summary>
     Private Sub SendSMS(ByVal SMStxt As String, ByVal numb As String)
-        DataCodingSchem = &H8
+        DataCodingScheme = MeldeRio.SMS.Encoder.SMS.ENUM_TP_DCS.UCS2
         SendSMSPDU(numb, SMStxt)
         Application.DoEvents()
     End Sub
@@ -313,7 +304,7 @@ Public Class frmSendSmsV
     ''' Encodes the message into one or more PDU strings and sends each one in order.
     ''' </summary>
     Private Sub SendSMSPDU(ByVal numb As String, ByVal SMStxt As String)
-        PDUCodes = GetPDU(lblSmsCenter.Text, numb, Val(DataCodingSchem), Val(MeldeRio.SMS.Encoder.SMS.ENUM_TP_VALID_PERIOD.Maximum), 0, False, SMStxt)
+        PDUCodes = GetPDU(lblSmsCenter.Text, numb, DataCodingScheme, MeldeRio.SMS.Encoder.SMS.ENUM_TP_VALID_PERIOD.Maximum, 0, False, SMStxt)
         Application.DoEvents()
 
         For i As Integer = 0 To PDUCodes.Length - 1
@@ -377,13 +368,10 @@ Public Class frmSendSmsV
     ''' </summary>
     Private Sub SendPDU(ByVal SMSPDu As String, ByVal ELength As Integer)
 
-        Dim lastinput As String
-        lastinput = "AT+CMGS=" & ELength
-        SP1.WriteLine(lastinput & vbCr)
+        SP1.WriteLine("AT+CMGS=" & ELength & vbCr)
         Threading.Thread.Sleep(Val(TXTp2.Text))
         Application.DoEvents()
-        lastinput = SMSPDu
-        SP1.WriteLine(lastinput & Chr(&H1A))
+        SP1.WriteLine(SMSPDu & Chr(&H1A))
         Threading.Thread.Sleep(Val(lblAvgWait.Text))
         Application.DoEvents()
     End Sub
@@ -454,13 +442,11 @@ Public Class frmSendSmsV
         ' Any error, such as a port that cannot be opened, jumps to BYPASS and returns False, so
         ' TryToConnect moves on to the next device.
         On Error GoTo BYPASS
-        Dim lastinput As String
         Dim lastSignal As String
-        lastinput = Eport
 
         If SP1.IsOpen Then SP1.Close()
-        SP1.PortName = lastinput
-        lblPort.Text = lastinput
+        SP1.PortName = Eport
+        lblPort.Text = Eport
 
         If Not SP1.IsOpen Then SP1.Open()
         SP1.WriteLine("AT+CIMI" & vbCr)
@@ -535,7 +521,6 @@ BYPASS:
         On Error Resume Next
 
         Dim ports(100) As String
-        Dim ConnetionPort As String
         Dim LengOfPort As Integer
         Dim ss As Integer
         Dim lastSignal As String
@@ -554,11 +539,9 @@ BYPASS:
         lblPort.Text = ""
 
         For ss = LengOfPort To 0 Step -1
-            ConnetionPort = ports(ss)
-
             If SP1.IsOpen Then SP1.Close()
 
-            SP1.PortName = ConnetionPort
+            SP1.PortName = ports(ss)
 
             If Not SP1.IsOpen Then SP1.Open()
             SP1.WriteLine("AT+CLIP=1" & vbCr)
@@ -703,7 +686,7 @@ ByVal e As System.EventArgs) Handles btnReConnect.Click
     ''' Order matters: Reset must create objData before GetTotalOFsms queries it. TryToConnect may
     ''' end the application before the count runs.
     ''' </summary>
-    Private Sub frmDialer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSendSmsV_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         On Error Resume Next
         Me.Text = publicdic.Maintitletxt

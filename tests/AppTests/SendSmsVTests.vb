@@ -53,7 +53,7 @@ Public Class SendSmsVTests
             outbox.DatabaseCommand("insert into outbox (smstxt, snumber) values ('hi', '" & number & "')")
         Next
         SetPrivate(form, "objData", outbox)
-        Click(form, "frmDialer_Load")
+        Click(form, "frmSendSmsV_Load")
         Assert.Equal({"2", "1", "1", "5"}, {Ctl(Of Control)(form, "lblCountM").Text, Ctl(Of Control)(form, "lblCountV").Text,
                                            Ctl(Of Control)(form, "lblCountE").Text, Ctl(Of Control)(form, "lblCount").Text})
     End Sub
