@@ -85,29 +85,26 @@ Public Class frmMain
     GettimefromNow = MDY
   End Function
 
-  Private Function GetTimeElpsFromNum(ByVal EE As Long) As String
+  Private Function GetTimeElpsFromNum(ByVal ETicks As Long) As String
     On Error Resume Next
     Dim tmpS As Long, h1 As Integer, m1 As Integer, s1 As Integer
 
-    tmpS = EE / TimeSpan.TicksPerSecond
+    tmpS = ETicks / TimeSpan.TicksPerSecond
     h1 = Int(tmpS / 3600)
     tmpS = tmpS - (h1 * 3600)
     m1 = Int(tmpS / 60)
     tmpS = tmpS - (m1 * 60)
     s1 = tmpS
 
-    Dim MDY As String
-    MDY = h1.ToString("00") & ":" & m1.ToString("00") & ":" & s1.ToString("00")
-    GetTimeElpsFromNum = MDY
+    GetTimeElpsFromNum = h1.ToString("00") & ":" & m1.ToString("00") & ":" & s1.ToString("00")
   End Function
 
 
   Private Sub TestNumbers()
     On Error Resume Next
     Dim RetCode As String
-    Dim TestSpeed As Long
-    Dim RemainTimec As Long = Nothing
-    Dim cindx As Integer = 0
+    Dim SecPerSms As Long
+    Dim SmsPerHour As Long
     Dim i As Integer
 
     lblTestSpeed.Text = ""
@@ -146,13 +143,13 @@ Public Class frmMain
         ElapsTimec = Now.Ticks - begainTime
         lblElapsTime.Text = GetTimeElpsFromNum(ElapsTimec)
         If Val(lblC01.Text) >= 1 Then
-          TestSpeed = Int(ElapsTimec / TimeSpan.TicksPerSecond / Val(lblC01.Text))
-          If TestSpeed >= 1 Then RemainTimec = Int(3600 / TestSpeed * 1.4)
+          SecPerSms = Int(ElapsTimec / TimeSpan.TicksPerSecond / Val(lblC01.Text))
+          If SecPerSms >= 1 Then SmsPerHour = Int(3600 / SecPerSms * 1.4)
 
-          lblTestSpeed.Text = RemainTimec & " /Hr"
-          Dim tmpx As Long = Val(lblC02.Text) * TestSpeed
-          lblRemTime.Text = GetTimeElpsFromNum(tmpx * TimeSpan.TicksPerSecond)
-          lblFinTime.Text = DateAdd(DateInterval.Second, tmpx, Now()).ToString()
+          lblTestSpeed.Text = SmsPerHour & " /Hr"
+          Dim RemainSecs As Long = Val(lblC02.Text) * SecPerSms
+          lblRemTime.Text = GetTimeElpsFromNum(RemainSecs * TimeSpan.TicksPerSecond)
+          lblFinTime.Text = DateAdd(DateInterval.Second, RemainSecs, Now()).ToString()
         End If
 
         If CancelFlag = True Then
@@ -206,25 +203,23 @@ Public Class frmMain
     objData.DatabaseCommandBal("Update clientstable Set currbal = " & Val(lblCurrBal.Text) & " where ecode = " & Val(mainEcode))
   End Sub
 
-  Private Sub updateBalanceFault(ByVal EE As Integer)
+  Private Sub updateBalanceFault(ByVal ECount As Integer)
     On Error Resume Next
     'update portfolio in clients table
-    objData.DatabaseCommand("Update clientstable Set retbal =  retbal+" & EE.ToString() & " where ecode = " & Val(mainEcode))
+    objData.DatabaseCommand("Update clientstable Set retbal =  retbal+" & ECount.ToString() & " where ecode = " & Val(mainEcode))
   End Sub
 
 
   Private Function SendThisSms(ByVal SMStxt As String, ByVal numb As String) As Integer
     On Error GoTo NoAnswer
-    Dim RetVal As Integer
-    Dim Obj1 As New MeldeRio.VLsms.Service
-    RetVal = Obj1.SendSMS(TornetraUser, TornetraPass, SMStxt, "A", lblNike.Text, numb)
-    Return RetVal
+    Dim Gateway As New MeldeRio.VLsms.Service
+    Return Gateway.SendSMS(TornetraUser, TornetraPass, SMStxt, "A", lblNike.Text, numb)
 NoAnswer:
     'no answer from the gateway: the fault is recorded under the error's number
     Return Err.Number
   End Function
 
-  Private Sub AddNewSmsFault(ByVal EE As Integer)
+  Private Sub AddNewSmsFault(ByVal ERetErr As Integer)
     'Add New sms in file
     On Error Resume Next
     objData.DatabaseCommand("Insert Into faultsms (ecode,ename,smstxt,smscount,tonum,edate,retErr,etime)" & _
@@ -235,7 +230,7 @@ NoAnswer:
                         " " & SmsCounts & " , '" & _
                         MySqlText(lblNum.Text.Trim()) & "', '" & _
                         Date.Today().Date.ToString() & "', " & _
-                        " " & EE & " , '" & _
+                        " " & ERetErr & " , '" & _
                         Now.Hour.ToString() & ":" & _
                         Now.Minute.ToString() & "')")
   End Sub
