@@ -134,7 +134,7 @@ Public Class frmSendSmsV
         Application.DoEvents()
 
 
-        SP1.WriteLine("AT+CPMS=" & Chr(34) & "SM" & Chr(34) & vbCr)
+        SP1.WriteLine("AT+CPMS=" & ControlChars.Quote & "SM" & ControlChars.Quote & vbCr)
         Threading.Thread.Sleep(200)
         For msgIndex As Integer = 0 To 30
             SP1.WriteLine("AT+CMGD=" & msgIndex.ToString() + vbCr)
